@@ -1,0 +1,257 @@
+Partial Public Class Categorie
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Categorie_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+
+        I = 1
+
+        ' Indices 1 to 14 are wired here; CheckCat0 and DescrCateg0 get their Click handlers from
+        ' the Handles clauses instead, so the loop starts at 1.
+        While I < 15
+            AddHandler DescrCateg(I).Click, AddressOf Me.DescrCateg_Click
+            AddHandler CheckCat(I).Click, AddressOf Me.CheckCat_Click
+            ' The reset has to come before the file checks below, which disable locked categories
+            ' again; done the other way round, those locks would be undone.
+            CheckCat(I).Enabled = 1
+            CheckCat(I).Checked = 0
+            I = I + 1
+        End While
+
+        Me.NomJoueur.Text = Nom(IdCateg).Text
+        ' Str puts a leading space before a non-negative number, so Right keeps only the digits: 7
+        ' gives " 7" and then "c07.gif", and 12 gives "c12.gif". A value of 100 or more keeps only
+        ' its last two digits.
+        If Faceno(IdCateg).Value < 10 Then
+            PIC = "c0" & Strings.Right(Str(Faceno(IdCateg).Value), 1) & ".gif"
+        Else
+            PIC = "c" & Strings.Right(Str(Faceno(IdCateg).Value), 2) & ".gif"
+        End If
+        ' The path is relative, so it is looked up in the current working directory. FromFile
+        ' throws if the file is missing.
+        Me.FaceJoueur.Image = System.Drawing.Image.FromFile(PIC)
+
+        ' This counts the category files present, plus one. Category 1 has no file check and is
+        ' never locked here.
+        NoHagCount = 1
+
+        If My.Computer.FileSystem.FileExists("General1.qad") Then
+            Me.OrderGen1.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderGen1.Visible = 1
+            ' A missing file shows that category's order button and locks its checkbox. Each later
+            ' check follows the same pairing: one file, one Order button, one CheckCat from 3 to
+            ' 14.
+            Me.CheckCat2.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("General2.qad") Then
+            Me.OrderGen2.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderGen2.Visible = 1
+            Me.CheckCat3.Enabled = 0
+
+        End If
+        If My.Computer.FileSystem.FileExists("Citation.qad") Then
+            Me.OrderQuote.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderQuote.Visible = 1
+            Me.CheckCat4.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("Perso.qad") Then
+            Me.OrderChar.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderChar.Visible = 1
+            Me.CheckCat5.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("Livres.qad") Then
+            Me.OrderBooks.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderBooks.Visible = 1
+            Me.CheckCat6.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("Jesus.qad") Then
+            Me.OrderJesus.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderJesus.Visible = 1
+            Me.CheckCat7.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("Enfants.qad") Then
+            Me.OrderChild.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderChild.Visible = 1
+            Me.CheckCat8.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("Sagesse.qad") Then
+            Me.OrderPoet.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderPoet.Visible = 1
+            Me.CheckCat9.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("Prophete.qad") Then
+            Me.OrderProph.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderProph.Visible = 1
+            Me.CheckCat10.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("Chrono.qad") Then
+            Me.OrderTime.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderTime.Visible = 1
+            Me.CheckCat11.Enabled = 0
+
+        End If
+        If My.Computer.FileSystem.FileExists("Geo.qad") Then
+            Me.OrderGeo.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderGeo.Visible = 1
+            Me.CheckCat12.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("Curieux.qad") Then
+            Me.OrderCurio.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderCurio.Visible = 1
+            Me.CheckCat13.Enabled = 0
+
+        End If
+
+        If My.Computer.FileSystem.FileExists("Nombres.qad") Then
+            Me.OrderNumb.Visible = 0
+            NoHagCount = NoHagCount + 1
+        Else
+            Me.OrderNumb.Visible = 1
+            Me.CheckCat14.Enabled = 0
+
+        End If
+
+        ' Fourteen is reached only when all thirteen files exist. NoHaggle is only ever set to 1
+        ' here, never cleared.
+        If NoHagCount = 14 Then
+            NoHaggle = 1
+        End If
+
+        CheckCateg()
+
+    End Sub
+
+    Private Sub DescrCateg_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Handles DescrCateg0.Click
+        ' Tag must hold the category index.
+        IdDescr = sender.Tag
+        Description.Height = 268
+        ' Equal minimum and maximum sizes keep the dialog from being resized.
+        Description.MaximumSize = New System.Drawing.Size(653, 268)
+        Description.MinimumSize = New System.Drawing.Size(653, 268)
+
+        Description.ShowDialog()
+    End Sub
+
+    Private Sub SelectAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Handles SelectAll.Click
+
+        ' Setting Checked from code does not raise Click, so ZCatPlay has to be updated here as
+        ' well. Locked categories stay unticked.
+        I = 1
+        While I < 15
+            If CheckCat(I).Enabled = True Then
+                CheckCat(I).Checked = 1
+                ZCatPlay(IdCateg, I) = 1
+            End If
+            I = I + 1
+        End While
+        CheckCateg()
+    End Sub
+
+    Private Sub EraseAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Handles EraseAll.Click
+        ' Unlike SelectAll, this also clears locked categories. Index 0 is left alone by both.
+        I = 1
+        While I < 15
+            CheckCat(I).Checked = 0
+            ZCatPlay(IdCateg, I) = 0
+            I = I + 1
+        End While
+        CheckCateg()
+    End Sub
+
+    Private Sub Starting_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Handles Starting.Click
+        ' Nothing is saved here; each tick has already been written to ZCatPlay as it was made.
+        Me.Close()
+    End Sub
+
+    Private Sub CheckCat_Click(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Handles CheckCat0.Click
+        ' Tag must match the checkbox's index in CheckCat, because the same value also picks the
+        ' ZCatPlay column.
+        If CheckCat(sender.Tag).Checked Then
+            ZCatPlay(IdCateg, sender.Tag) = 1
+        Else
+            ZCatPlay(IdCateg, sender.Tag) = 0
+        End If
+
+        CheckCateg()
+    End Sub
+
+    ''' <summary>
+    ''' Every Order button opens the same dialog. It is not told which category was clicked.
+    ''' </summary>
+    Private Sub OrderGen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderGen1.Click
+
+        Order.ShowDialog()
+
+    End Sub
+
+    Private Sub OrderGen2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderGen2.Click
+
+        Order.ShowDialog()
+
+    End Sub
+
+    Private Sub OrderQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderQuote.Click
+
+        Order.ShowDialog()
+
+    End Sub
+
+    Private Sub OrderChar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderChar.Click
+
+        Order.ShowDialog()
+
+    End Sub
+
+    Private Sub OrderBooks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderBooks.Click
+
+        Order.ShowDialog()
+
+    End Sub
+
+End Class

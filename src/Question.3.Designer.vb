@@ -1,0 +1,4 @@
+Partial Class Question
+    Inherits System.Windows.Forms.Form
+
+End Class

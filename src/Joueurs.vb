@@ -121,7 +121,7 @@ Public Class Joueurs
 
     End Sub
 
-    Private Sub Faceno_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Faceno1.ValueChanged
+    Private Sub Faceno_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Tag holds the row number "1" to "4", and it is used as the array index for every control
         ' in that row.
         If Faceno(sender.Tag).Value < 10 Then
@@ -140,7 +140,7 @@ Public Class Joueurs
         End If
     End Sub
 
-    Private Sub NoLayer_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoLayer1.ValueChanged
+    Private Sub NoLayer_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If NoLayer(sender.Tag).Value > 1 Then
             Laye(sender.Tag).Text = NoLayer(sender.Tag).Value & " Couches"
         Else

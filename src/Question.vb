@@ -1,7 +1,7 @@
 Partial Public Class Question
     Inherits System.Windows.Forms.Form
 
-    Private Sub Question_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Question_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ReadyAnswer = 0
         ResOrdiOk = 0
@@ -51,7 +51,7 @@ Partial Public Class Question
         '----------------------------------------------
         '   Player's picture
         '----------------------------------------------
-        If Fac(RankJ) < 10 Then PIC = "c0" + Right(Str(Fac(RankJ)), 1) + ".gif" Else PIC = "c" + Right(Str(Fac(RankJ)), 2) + ".gif"
+        If Fac(RankJ) < 10 Then PIC = "c0" + Microsoft.VisualBasic.Right(Str(Fac(RankJ)), 1) + ".gif" Else PIC = "c" + Microsoft.VisualBasic.Right(Str(Fac(RankJ)), 2) + ".gif"
 
         ' Fac is zero-padded to two digits for the file name: Fac 7 gives c07.gif and Fac 12 gives
         ' c12.gif. Str puts a leading space before positive numbers, so only the right-hand digits
@@ -146,9 +146,9 @@ Partial Public Class Question
         ' 5 gives Zcarte05.gif.
         If ITime = 24 Then
             If NoCard < 10 Then
-                CarteMin.Image = Image.FromFile("Zcarte0" + Right(Str(NoCard), 1) + ".gif")
+                CarteMin.Image = Image.FromFile("Zcarte0" + Microsoft.VisualBasic.Right(Str(NoCard), 1) + ".gif")
             Else
-                CarteMin.Image = Image.FromFile("Zcarte" + Right(Str(NoCard), 2) + ".gif")
+                CarteMin.Image = Image.FromFile("Zcarte" + Microsoft.VisualBasic.Right(Str(NoCard), 2) + ".gif")
             End If
         End If
 

@@ -516,4 +516,77 @@ Partial Public Class Question
 
     End Sub
 
+    ''' <summary>
+    ''' Turns the card's CarteId into the turn's stakes. Digits 1 to 6 are the layers that a right
+    ''' answer adds to the helmet, breastplate, belt, sword, shield and shoes, digits 7 to 12 those
+    ''' that a wrong answer takes away. RewaMet holds the meter points each one moves, rounded to
+    ''' the nearest unit, so that AdjustMeter ends within 1 of the targets of GiveResults.
+    ''' </summary>
+    Sub InfoReward()
+        Dim Signs() As PictureBox = {Nothing, RightHelm, RightBrea, RightBelt, RightSwor, RightShie, RightShoe,
+                                     WrongHelm, WrongBrea, WrongBelt, WrongSwor, WrongShie, WrongShoe}
+        For Digit As Integer = 1 To 12
+            Rewa(Digit) = Val(Mid(CarteId(NoCard), Digit, 1))
+            If Digit > 6 Then Rewa(Digit) = -Rewa(Digit)
+            RewaMet(Digit) = Int(System.Math.Abs(Rewa(Digit)) * StepLay(RankJ) + 0.5)
+            If Rewa(Digit) <> 0 And Signs(Digit).Image Is Nothing Then
+                If Digit < 7 Then Signs(Digit).Image = My.Resources.SignePlus Else Signs(Digit).Image = My.Resources.SigneMoins
+            End If
+            Signs(Digit).Visible = (Rewa(Digit) <> 0)
+        Next Digit
+    End Sub
+
+    ''' <summary>
+    ''' Reads question NoQuesTrim of category CatChosen, still coded, into ZQue, ZRep(1) to ZRep(4)
+    ''' and ZRef. A category file holds six lines a question: the question, the answers shown in
+    ''' slots 1 to 4 and the reference line.
+    ''' </summary>
+    Sub Lecture()
+        Dim Fichiers() As String = {"", "Quizbase.qad", "General1.qad", "General2.qad", "Citation.qad", "Perso.qad", "Livres.qad", "Jesus.qad",
+                                    "Enfants.qad", "Sagesse.qad", "Prophete.qad", "Chrono.qad", "Geo.qad", "Curieux.qad", "Nombres.qad"}
+        CatChosenFile = Fichiers(CatChosen)
+        Dim Lignes() As String = System.IO.File.ReadAllLines(CatChosenFile, System.Text.Encoding.GetEncoding(1252))
+        Dim Debut As Integer = (NoQuesTrim - 1) * 6
+        ZQue = Lignes(Debut)
+        For J = 1 To 4
+            ZRep(J) = Lignes(Debut + J)
+        Next J
+        ZRef = Lignes(Debut + 5)
+    End Sub
+
+    ''' <summary>
+    ''' Cards 47 to 49 help the weak point: NoWeak becomes the current player's weakest piece, the
+    ''' first in the order helmet, breastplate, belt, sword, shield, shoes on a tie, and the card's
+    ''' digit moves to that piece's place in CarteId.
+    ''' </summary>
+    Sub RankItems()
+        Dim Pieces() As Single = {0, ZHelm(RankJ), ZBrea(RankJ), ZBelt(RankJ), ZSwor(RankJ), ZShie(RankJ), ZShoe(RankJ)}
+        NoWeak = 1
+        For I = 2 To 6
+            If Pieces(I) < Pieces(NoWeak) Then NoWeak = I
+        Next I
+        CarteId(NoCard) = StrDup(NoWeak - 1, "0") & Mid(CarteId(NoCard), 1, 1) & StrDup(12 - NoWeak, "0")
+    End Sub
+
+    ''' <summary>
+    ''' Lists players 1 to NPlay on the board, best overall score first. A player passes another
+    ''' only with a higher score, so ties keep the player order.
+    ''' </summary>
+    Sub Ranking()
+        For RkNo = 1 To NPlay
+            Rk(RkNo) = RkNo
+        Next RkNo
+        For RkNo = 2 To NPlay
+            RkInc = RkNo
+            Do While RkInc > 1 AndAlso ZOver(Rk(RkInc - 1)) < ZOver(Rk(RkInc))
+                Rank1 = Rk(RkInc) : Rk(RkInc) = Rk(RkInc - 1) : Rk(RkInc - 1) = Rank1
+                RkInc = RkInc - 1
+            Loop
+        Next RkNo
+        For RkNo = 1 To NPlay
+            RankName(RkNo).Text = Nam(Rk(RkNo))
+            RankScor(RkNo).Value = ZOver(Rk(RkNo))
+        Next RkNo
+    End Sub
+
 End Class

@@ -250,7 +250,7 @@ Partial Public Class Question
         '
         ' Quite rare but happens (??????)
         If CandleUsed = 36 Then
-            Call NewAttrib()
+            Call Joueurs.AttribCandle()
             For I = 1 To 36 : Candle(I).Image = System.Drawing.Bitmap.FromFile("Button-CandleOn.gif")
                 CandleCheck(I) = 0
             Next I

@@ -1,7 +1,7 @@
 Partial Public Class Categorie
     Inherits System.Windows.Forms.Form
 
-    Private Sub Categorie_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Categorie_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         I = 1
 
@@ -222,9 +222,22 @@ Partial Public Class Categorie
     End Sub
 
     ''' <summary>
+    ''' Brings the window into line with the player's choice in ZCatPlay: ticks the chosen
+    ''' categories, and shows and stores in ZVolDataPlay the number of questions they hold.
+    ''' </summary>
+    Sub CheckCateg()
+        ZVolDataPlay(IdCateg) = 0
+        For J = 1 To 14
+            CheckCat(J).Checked = (ZCatPlay(IdCateg, J) = 1)
+            If ZCatPlay(IdCateg, J) = 1 Then ZVolDataPlay(IdCateg) = ZVolDataPlay(IdCateg) + VolData(J)
+        Next J
+        TotalData.Text = ZVolDataPlay(IdCateg)
+    End Sub
+
+    ''' <summary>
     ''' Every Order button opens the same dialog. It is not told which category was clicked.
     ''' </summary>
-    Private Sub OrderGen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderGen1.Click
+    Private Sub OrderGen1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrderGen1.Click, OrderJesus.Click, OrderChild.Click, OrderPoet.Click, OrderProph.Click, OrderTime.Click, OrderGeo.Click, OrderCurio.Click, OrderNumb.Click
 
         Order.ShowDialog()
 

@@ -1,0 +1,161 @@
+<Collection("Jeu")>
+Public Class BoardTests
+
+    Private Shared Sub AssertStartState(ByVal B As Quete)
+        Assert.Equal(312, B.PictureBox1.Left)
+        For Each P As Control In {B.PanelHelmet, B.PanelBreast, B.PanelBelt, B.PanelSword, B.PanelShield, B.PanelShoes, B.PanelPlayer, B.PanelCandle}
+            Assert.False(P.Visible, P.Name)
+        Next
+        Assert.False(B.TerminerUnePartieToolStripMenuItem.Enabled)
+        Assert.True(B.DébuterUnePartieToolStripMenuItem.Enabled)
+        Assert.True(B.DebuterPartie.Visible)
+    End Sub
+
+    <Fact>
+    Sub TheApplicationOpensTheBoardInItsStartState()
+        Ui.Run(Sub()
+                   Dim B As Quete = Ui.Board()
+                   Assert.Same(ArmureDeluxe.My.MyProject.Forms.Quete, B)
+                   AssertStartState(B)
+                   Assert.Equal(49, Enumerable.Range(1, 79).Count(Function(N) CardActiv(N) = 1))
+                   Assert.True(Enumerable.Range(50, 30).All(Function(N) CardActiv(N) = 0))
+                   Assert.Equal(50, VolData(1))
+                   Assert.True(Enumerable.Range(2, 13).All(Function(N) VolData(N) = 500))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub DebuterUnePartieStartsAGameOfAHumanAndAComputer()
+        Ui.Run(Sub()
+                   Ui.StartGame({"Anne", "Ordi"}, {False, True})
+                   Dim B As Quete = Ui.Board()
+                   Try
+                       Assert.Contains("Pensee", Ui.Answered)
+                       For Each P As Control In {B.PanelHelmet, B.PanelBreast, B.PanelBelt, B.PanelSword, B.PanelShield, B.PanelShoes, B.PanelPlayer, B.PanelCandle}
+                           Assert.True(P.Visible, P.Name)
+                       Next
+                       Assert.False(B.PictureBox1.Bounds.IntersectsWith(B.PanelCandle.Bounds))
+                       Assert.True(B.TerminerUnePartieToolStripMenuItem.Enabled)
+                       Assert.False(B.DébuterUnePartieToolStripMenuItem.Enabled)
+                       Assert.False(B.DebuterPartie.Visible)
+                       Assert.Equal(2, NPlay)
+                       Assert.Equal(1, PlayOrdi(2))
+                       Assert.Equal(1, RankJ)
+                       Assert.Equal("Anne", RankName(1).Text)
+                       Assert.Equal("Ordi", RankName(2).Text)
+                   Finally
+                       Ui.Click(B.TerminerUnePartieToolStripMenuItem)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub QuittingThePlayersTableStartsNoGame()
+        Ui.Run(Sub()
+                   Ui.Expect("Joueurs", Sub(F) Ui.Click(Jeu.Joueurs.QuitGame))
+                   Dim B As Quete = Ui.Board()
+                   Ui.Click(B.DébuterUnePartieToolStripMenuItem)
+                   Assert.Equal(1, Reini)
+                   AssertStartState(B)
+               End Sub)
+    End Sub
+
+    ''' <summary>Plays the card now showing and answers its question right.</summary>
+    Friend Shared Sub ExpectTurn()
+        Ui.Expect("CarteShow", Sub(F) Ui.Click(Jeu.CarteShow.Sortie), Function(F) ITime2 >= 61)
+        Ui.Expect("Question", Sub(F)
+                                  Dim Q As Question = Jeu.Question
+                                  If Q.LetOrdi.Visible Then Ui.Click(Q.LetOrdi) Else Ui.Click(AnswerMain(ZOrd(1)))
+                                  Ui.Click(Q.Sortie)
+                              End Sub, Function(F) ITime >= 91)
+    End Sub
+
+    <Fact>
+    Sub ACandleTurnsItsCardOnceOnly()
+        Ui.Run(Sub()
+                   Ui.StartGame({"Anne"}, {False})
+                   Dim B As Quete = Ui.Board()
+                   Try
+                       Ui.Answered.Clear()
+                       ExpectTurn()
+                       Ui.Click(B.Candle05)
+                       Assert.Equal(5, NoCandle)
+                       Assert.Equal(CandleVal(5), NoCard)
+                       Assert.Equal(1, CandleCheck(5))
+                       Assert.Equal(1, CandleUsed)
+                       Assert.Equal({"CarteShow", "Question"}, Ui.Answered)
+                       Ui.Click(B.Candle05)
+                       Assert.Equal(1, CandleUsed)
+                       Assert.Equal(2, Ui.Answered.Count)
+                   Finally
+                       Ui.Click(B.TerminerUnePartieToolStripMenuItem)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub AComputerTurnLightsAnUnplayedCandleByItself()
+        Ui.Run(Sub()
+                   Ui.StartGame({"Anne", "Ordi"}, {False, True})
+                   Dim B As Quete = Ui.Board()
+                   Try
+                       For N As Integer = 1 To 36
+                           CandleCheck(N) = If(N = 17, 0, 1)
+                       Next
+                       CandleUsed = 20
+                       ExpectTurn()
+                       RankJ = 2
+                       CandleOrdi = 1
+                       Ui.Wait(3000)
+                       Dim Start As DateTime = DateTime.Now
+                       Do While Ui.Answered.Count < 2 And DateTime.Now < Start.AddSeconds(20)
+                           Ui.Wait(100)
+                       Loop
+                       Assert.Equal(17, NoCandle)
+                       Assert.Equal(CandleVal(17), NoCard)
+                       Assert.Equal(21, CandleUsed)
+                       Assert.Equal(0, CandleOrdi)
+                       Assert.Equal(1, RankJ)
+                   Finally
+                       Ui.Click(B.TerminerUnePartieToolStripMenuItem)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub TerminerUnePartieBringsBackTheStartStateAndKeepsThePlayers()
+        Ui.Run(Sub()
+                   Ui.StartGame({"Anne", "Ordi"}, {False, True})
+                   Dim B As Quete = Ui.Board()
+                   CandleOrdi = 1
+                   Ui.Click(B.TerminerUnePartieToolStripMenuItem)
+                   AssertStartState(B)
+                   Assert.Equal(0, CandleOrdi)
+                   Assert.Equal(1, StylSort)
+                   Assert.Equal("Ordi", Nam(2))
+                   Ui.Wait(800)
+                   Assert.Empty(Ui.Answered.Except({"Joueurs", "Categorie", "Pensee"}))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub EachArmourMenuItemOpensArmureOnItsPiece()
+        Ui.Run(Sub()
+                   Dim B As Quete = Ui.Board()
+                   Dim Items() As ToolStripItem = {B.CasqueDuSalutToolStripMenuItem, B.CuirasseDeLaJusticeToolStripMenuItem, B.CeintureDeLaVéritéToolStripMenuItem,
+                                                   B.ÉpéeDeLEspritToolStripMenuItem, B.BouclierDeLaFoiToolStripMenuItem, B.ChaussuresDeLaPaixToolStripMenuItem}
+                   Dim Titles() As String = {"Le Casque du Salut", "La Cuirasse de la Justice", "La Ceinture de la Vérité", "L'Épée de l'Esprit", "Le Bouclier de la Foi", "Les Chaussures de la Paix"}
+                   For N As Integer = 0 To 5
+                       Dim Title As String = Nothing
+                       Ui.Expect("Armure", Sub(F)
+                                               Title = F.Text
+                                               Ui.Click(Jeu.Armure.Sortie)
+                                           End Sub)
+                       Ui.Click(Items(N))
+                       Assert.Equal(N + 1, ArmorMenu)
+                       Assert.Equal(Titles(N), Title)
+                   Next
+               End Sub)
+    End Sub
+
+End Class

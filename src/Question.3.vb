@@ -138,21 +138,21 @@ Partial Public Class Question
         Sortie.Focus()
     End Sub
     ' For the result
-    Private Sub Resul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Resul1.Click
+    Private Sub Resul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Resul1.Click, Resul2.Click, Resul3.Click, Resul4.Click
         Sortie.Focus()
     End Sub
 
     '***** Mouse action over the 4 possible answers *****
     '****************************************************
     ' Data gathering, depending on which answer is clicked
-    Private Sub Answer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Answer1.Click
+    Private Sub Answer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Answer1.Click, Answer2.Click, Answer3.Click, Answer4.Click
         ' Tag must hold the answer slot 1 to 4, since it indexes AnswerMain and AngDesac.
         III = sender.Tag : RegAnswer()
     End Sub
-    Private Sub LabelNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelNo1.Click
+    Private Sub LabelNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelNo1.Click, LabelNo2.Click, LabelNo3.Click, LabelNo4.Click
         III = sender.Tag : RegAnswer()
     End Sub
-    Private Sub AnswText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnswText1.Click
+    Private Sub AnswText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnswText1.Click, AnswText2.Click, AnswText3.Click, AnswText4.Click
         III = sender.Tag : RegAnswer()
     End Sub
     Private Sub HelpAngel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpAngel.Click

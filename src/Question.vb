@@ -87,13 +87,6 @@ Partial Public Class Question
 
         Refer.Text = ""
         For I = 1 To 4
-            AddHandler AnswerMain(I).Click, AddressOf Answer_Click
-            AddHandler AnswTextMain(I).Click, AddressOf AnswText_Click
-            AddHandler LabelNoMain(I).Click, AddressOf LabelNo_Click
-            AddHandler ResulMain(I).Click, AddressOf Resul_Click
-        Next I
-
-        For I = 1 To 4
             ' Clears only the strikeout and keeps any other style on the answer font.
             AnswTextMain(I).Font = New Font(AnswTextMain(I).Font, AnswTextMain(I).Font.Style And Not FontStyle.Strikeout)
             ResulMain(I).Visible = False

@@ -25,7 +25,10 @@ Public Class ArmureActiv
             ' Click is used rather than CheckedChanged. Changes made from code (category switch,
             ' loading, Activer) raise no Click, so only user actions go through the deactivation
             ' count.
+            ' Load runs at every opening: the handlers come off first, so that a click counts once.
+            RemoveHandler ActCard(I).Click, AddressOf ActCard_Click
             AddHandler ActCard(I).Click, AddressOf ActCard_Click
+            RemoveHandler PicSet(I).Click, AddressOf PicSet_Click
             AddHandler PicSet(I).Click, AddressOf PicSet_Click
 
         Next

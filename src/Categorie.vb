@@ -8,6 +8,9 @@ Partial Public Class Categorie
         ' Indices 1 to 14 are wired here; CheckCat0 and DescrCateg0 get their Click handlers from
         ' the Handles clauses instead, so the loop starts at 1.
         While I < 15
+            ' Load runs at every opening: the handler comes off first, so that one click opens one
+            ' description.
+            RemoveHandler DescrCateg(I).Click, AddressOf Me.DescrCateg_Click
             AddHandler DescrCateg(I).Click, AddressOf Me.DescrCateg_Click
             AddHandler CheckCat(I).Click, AddressOf Me.CheckCat_Click
             ' The reset has to come before the file checks below, which disable locked categories

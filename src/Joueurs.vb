@@ -107,11 +107,11 @@ Public Class Joueurs
                 Ang(I).Text = NoAng(I).Value & " Ange"
             End If
             ' NoLayer has a minimum of 1, so there is no division by zero. Below 10% the value is
-            ' cut to one decimal, otherwise it is rounded half up. For example, 3 gives 33%, 6
+            ' rounded half up to one decimal, otherwise to a whole number. For example, 3 gives 33%, 6
             ' gives 17%, 11 gives 9.1% and 20 gives 5%.
             StepLa(I) = 100 / NoLayer(I).Value
             If StepLa(I) < 10 Then
-                LayerPerc(I).Text = CStr(Int(StepLa(I) * 10) / 10) & "%"
+                LayerPerc(I).Text = CStr(Int(StepLa(I) * 10 + 0.5) / 10) & "%"
             ElseIf (StepLa(I) - Int(StepLa(I))) >= 0.5 Then
                 LayerPerc(I).Text = CStr(Int(StepLa(I) + 1)) & "%"
             Else
@@ -149,7 +149,7 @@ Public Class Joueurs
         ' This uses the same rounding as in Joueurs_Load, and the two must stay in step.
         StepLa(sender.Tag) = 100 / NoLayer(sender.Tag).Value
         If StepLa(sender.Tag) < 10 Then
-            LayerPerc(sender.Tag).Text = CStr(Int(StepLa(sender.Tag) * 10) / 10) & "%"
+            LayerPerc(sender.Tag).Text = CStr(Int(StepLa(sender.Tag) * 10 + 0.5) / 10) & "%"
         ElseIf (StepLa(sender.Tag) - Int(StepLa(sender.Tag))) >= 0.5 Then
             LayerPerc(sender.Tag).Text = CStr(Int(StepLa(sender.Tag) + 1)) & "%"
         Else

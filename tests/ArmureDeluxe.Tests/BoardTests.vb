@@ -1,14 +1,11 @@
 <Collection("Jeu")>
 Public Class BoardTests
 
+    ''' <summary>The board with no game on, as Load leaves it and Winner.SettingOpt puts it back.</summary>
+    Friend Shared ReadOnly StartState() As Object = {312, "", True, False, True, New String("1"c, 49) & New String("0"c, 30), "50" & String.Concat(Enumerable.Repeat(",500", 13))}
+
     Private Shared Sub AssertStartState(ByVal B As Quete)
-        Assert.Equal(312, B.PictureBox1.Left)
-        For Each P As Control In {B.PanelHelmet, B.PanelBreast, B.PanelBelt, B.PanelSword, B.PanelShield, B.PanelShoes, B.PanelPlayer, B.PanelCandle}
-            Assert.False(P.Visible, P.Name)
-        Next
-        Assert.False(B.TerminerUnePartieToolStripMenuItem.Enabled)
-        Assert.True(B.DébuterUnePartieToolStripMenuItem.Enabled)
-        Assert.True(B.DebuterPartie.Visible)
+        Assert.Equal(StartState, Ui.StateOf(B))
     End Sub
 
     <Fact>
@@ -16,11 +13,7 @@ Public Class BoardTests
         Ui.Run(Sub()
                    Dim B As Quete = Ui.Board()
                    Assert.Same(ArmureDeluxe.My.MyProject.Forms.Quete, B)
-                   AssertStartState(B)
-                   Assert.Equal(49, Enumerable.Range(1, 79).Count(Function(N) CardActiv(N) = 1))
-                   Assert.True(Enumerable.Range(50, 30).All(Function(N) CardActiv(N) = 0))
-                   Assert.Equal(50, VolData(1))
-                   Assert.True(Enumerable.Range(2, 13).All(Function(N) VolData(N) = 500))
+                   Assert.Equal(StartState, Ui.Opened)
                End Sub)
     End Sub
 

@@ -111,11 +111,35 @@ Public Module Ui
     End Sub
 
     ''' <summary>
+    ''' Runs Body in a new working directory that holds the game's art and Quiz de Base, and these
+    ''' category files, written by the test from Quiz de Base.
+    ''' </summary>
+    Sub InFolder(ByVal Categories() As String, ByVal Body As Action)
+        Dim Home As String = Environment.CurrentDirectory
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(Folder)
+        For Each File As String In IO.Directory.GetFiles(Home)
+            If {".gif", ".jpg", ".bmp", ".qad"}.Contains(IO.Path.GetExtension(File)) Then IO.File.Copy(File, IO.Path.Combine(Folder, IO.Path.GetFileName(File)))
+        Next
+        For Each Category As String In Categories
+            IO.File.Copy(IO.Path.Combine(Home, "Quizbase.qad"), IO.Path.Combine(Folder, Category))
+        Next
+        Environment.CurrentDirectory = Folder
+        Try
+            Body()
+        Finally
+            Environment.CurrentDirectory = Home
+            IO.Directory.Delete(Folder, True)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Starts a game from «Débuter une partie» with these players, each choosing Quiz de Base in
     ''' Categorie; a player whose Computer entry is True plays as «Joueur Virtuel».
     ''' </summary>
     Sub StartGame(ByVal Names() As String, ByVal Computer() As Boolean)
         StylSort = 0
+        CandleOrdi = 0
         Expect("Joueurs", Sub(F)
                               For Row As Integer = 1 To 4
                                   Nom(Row).Text = If(Row <= Names.Length, Names(Row - 1), "")
@@ -141,8 +165,25 @@ Public Module Ui
         Dim App As New ArmureDeluxe.My.MyApplication()
         GetType(ArmureDeluxe.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(App, Nothing)
         Dim Main As Form = GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(App)
-        If Not Main.Visible Then Main.Show()
+        If Not Main.Visible Then
+            Main.Show()
+            Opened = StateOf(Main)
+        End If
         Return Main
+    End Function
+
+    ''' <summary>The board's state as its Load left it, when the board first opened.</summary>
+    Friend Opened As Object()
+
+    ''' <summary>
+    ''' What shows whether a game is on: the picture's Left, the visible panels, the two menu items
+    ''' and the button, then the active cards and the questions in each category.
+    ''' </summary>
+    Friend Function StateOf(ByVal B As Quete) As Object()
+        Dim Panels() As Control = {B.PanelHelmet, B.PanelBreast, B.PanelBelt, B.PanelSword, B.PanelShield, B.PanelShoes, B.PanelPlayer, B.PanelCandle}
+        Return {B.PictureBox1.Left, String.Join(",", Panels.Where(Function(P) P.Visible).Select(Function(P) P.Name)),
+                B.DébuterUnePartieToolStripMenuItem.Enabled, B.TerminerUnePartieToolStripMenuItem.Enabled, B.DebuterPartie.Visible,
+                String.Join("", Enumerable.Range(1, 79).Select(Function(N) CardActiv(N))), String.Join(",", Enumerable.Range(1, 14).Select(Function(N) VolData(N)))}
     End Function
 
 End Module

@@ -20,25 +20,22 @@ Public Class BoardTests
     <Fact>
     Sub DebuterUnePartieStartsAGameOfAHumanAndAComputer()
         Ui.Run(Sub()
-                   Ui.StartGame({"Anne", "Ordi"}, {False, True})
-                   Dim B As Quete = Ui.Board()
-                   Try
-                       Assert.Contains("Pensee", Ui.Answered)
-                       For Each P As Control In {B.PanelHelmet, B.PanelBreast, B.PanelBelt, B.PanelSword, B.PanelShield, B.PanelShoes, B.PanelPlayer, B.PanelCandle}
-                           Assert.True(P.Visible, P.Name)
-                       Next
-                       Assert.False(B.PictureBox1.Bounds.IntersectsWith(B.PanelCandle.Bounds))
-                       Assert.True(B.TerminerUnePartieToolStripMenuItem.Enabled)
-                       Assert.False(B.DébuterUnePartieToolStripMenuItem.Enabled)
-                       Assert.False(B.DebuterPartie.Visible)
-                       Assert.Equal(2, NPlay)
-                       Assert.Equal(1, PlayOrdi(2))
-                       Assert.Equal(1, RankJ)
-                       Assert.Equal("Anne", RankName(1).Text)
-                       Assert.Equal("Ordi", RankName(2).Text)
-                   Finally
-                       Ui.Click(B.TerminerUnePartieToolStripMenuItem)
-                   End Try
+                   Ui.PlayGame({"Anne", "Ordi"}, {False, True},
+                               Sub(B As Quete)
+                                   Assert.Contains("Pensee", Ui.Answered)
+                                   For Each P As Control In {B.PanelHelmet, B.PanelBreast, B.PanelBelt, B.PanelSword, B.PanelShield, B.PanelShoes, B.PanelPlayer, B.PanelCandle}
+                                       Assert.True(P.Visible, P.Name)
+                                   Next
+                                   Assert.False(B.PictureBox1.Bounds.IntersectsWith(B.PanelCandle.Bounds))
+                                   Assert.True(B.TerminerUnePartieToolStripMenuItem.Enabled)
+                                   Assert.False(B.DébuterUnePartieToolStripMenuItem.Enabled)
+                                   Assert.False(B.DebuterPartie.Visible)
+                                   Assert.Equal(2, NPlay)
+                                   Assert.Equal(1, PlayOrdi(2))
+                                   Assert.Equal(1, RankJ)
+                                   Assert.Equal("Anne", RankName(1).Text)
+                                   Assert.Equal("Ordi", RankName(2).Text)
+                               End Sub)
                End Sub)
     End Sub
 
@@ -66,52 +63,46 @@ Public Class BoardTests
     <Fact>
     Sub ACandleTurnsItsCardOnceOnly()
         Ui.Run(Sub()
-                   Ui.StartGame({"Anne"}, {False})
-                   Dim B As Quete = Ui.Board()
-                   Try
-                       Ui.Answered.Clear()
-                       ExpectTurn()
-                       Ui.Click(B.Candle05)
-                       Assert.Equal(5, NoCandle)
-                       Assert.Equal(CandleVal(5), NoCard)
-                       Assert.Equal(1, CandleCheck(5))
-                       Assert.Equal(1, CandleUsed)
-                       Assert.Equal({"CarteShow", "Question"}, Ui.Answered)
-                       Ui.Click(B.Candle05)
-                       Assert.Equal(1, CandleUsed)
-                       Assert.Equal(2, Ui.Answered.Count)
-                   Finally
-                       Ui.Click(B.TerminerUnePartieToolStripMenuItem)
-                   End Try
+                   Ui.PlayGame({"Anne"}, {False},
+                               Sub(B As Quete)
+                                   Ui.Answered.Clear()
+                                   ExpectTurn()
+                                   Ui.Click(B.Candle05)
+                                   Assert.Equal(5, NoCandle)
+                                   Assert.Equal(CandleVal(5), NoCard)
+                                   Assert.Equal(1, CandleCheck(5))
+                                   Assert.Equal(1, CandleUsed)
+                                   Assert.Equal({"CarteShow", "Question"}, Ui.Answered)
+                                   Ui.Click(B.Candle05)
+                                   Assert.Equal(1, CandleUsed)
+                                   Assert.Equal(2, Ui.Answered.Count)
+                               End Sub)
                End Sub)
     End Sub
 
     <Fact>
     Sub AComputerTurnLightsAnUnplayedCandleByItself()
         Ui.Run(Sub()
-                   Ui.StartGame({"Anne", "Ordi"}, {False, True})
-                   Dim B As Quete = Ui.Board()
-                   Try
-                       For N As Integer = 1 To 36
-                           CandleCheck(N) = If(N = 17, 0, 1)
-                       Next
-                       CandleUsed = 20
-                       ExpectTurn()
-                       RankJ = 2
-                       CandleOrdi = 1
-                       Ui.Wait(3000)
-                       Dim Start As DateTime = DateTime.Now
-                       Do While Ui.Answered.Count < 2 And DateTime.Now < Start.AddSeconds(20)
-                           Ui.Wait(100)
-                       Loop
-                       Assert.Equal(17, NoCandle)
-                       Assert.Equal(CandleVal(17), NoCard)
-                       Assert.Equal(21, CandleUsed)
-                       Assert.Equal(0, CandleOrdi)
-                       Assert.Equal(1, RankJ)
-                   Finally
-                       Ui.Click(B.TerminerUnePartieToolStripMenuItem)
-                   End Try
+                   Ui.PlayGame({"Anne", "Ordi"}, {False, True},
+                               Sub(B As Quete)
+                                   For N As Integer = 1 To 36
+                                       CandleCheck(N) = If(N = 17, 0, 1)
+                                   Next
+                                   CandleUsed = 20
+                                   ExpectTurn()
+                                   RankJ = 2
+                                   CandleOrdi = 1
+                                   Ui.Wait(3000)
+                                   Dim Start As DateTime = DateTime.Now
+                                   Do While Ui.Answered.Count < 2 And DateTime.Now < Start.AddSeconds(20)
+                                       Ui.Wait(100)
+                                   Loop
+                                   Assert.Equal(17, NoCandle)
+                                   Assert.Equal(CandleVal(17), NoCard)
+                                   Assert.Equal(21, CandleUsed)
+                                   Assert.Equal(0, CandleOrdi)
+                                   Assert.Equal(1, RankJ)
+                               End Sub)
                End Sub)
     End Sub
 

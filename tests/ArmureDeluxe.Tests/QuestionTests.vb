@@ -120,23 +120,20 @@ Public Class QuestionTests
     <Fact>
     Sub NewCandlesAreDealtAfterTheThirtySixth()
         Ui.Run(Sub()
-                   Ui.StartGame({"Anne"}, {False})
-                   Dim B As Quete = Ui.Board()
-                   Try
-                       For N As Integer = 1 To 35
-                           CandleCheck(N) = 1
-                       Next
-                       CandleUsed = 35
-                       BoardTests.ExpectTurn()
-                       Ui.Click(B.Candle36)
-                       Assert.Equal(0, CandleUsed)
-                       Assert.True(Enumerable.Range(1, 36).All(Function(N) CandleCheck(N) = 0))
-                       Dim Cards = Enumerable.Range(1, 36).Select(Function(N) CandleVal(N)).ToList()
-                       Assert.Equal(36, Cards.Distinct().Count())
-                       Assert.True(Cards.All(Function(C) C >= 1 And C <= 49))
-                   Finally
-                       Ui.Click(B.TerminerUnePartieToolStripMenuItem)
-                   End Try
+                   Ui.PlayGame({"Anne"}, {False},
+                               Sub(B As Quete)
+                                   For N As Integer = 1 To 35
+                                       CandleCheck(N) = 1
+                                   Next
+                                   CandleUsed = 35
+                                   BoardTests.ExpectTurn()
+                                   Ui.Click(B.Candle36)
+                                   Assert.Equal(0, CandleUsed)
+                                   Assert.True(Enumerable.Range(1, 36).All(Function(N) CandleCheck(N) = 0))
+                                   Dim Cards = Enumerable.Range(1, 36).Select(Function(N) CandleVal(N)).ToList()
+                                   Assert.Equal(36, Cards.Distinct().Count())
+                                   Assert.True(Cards.All(Function(C) C >= 1 And C <= 49))
+                               End Sub)
                End Sub)
     End Sub
 

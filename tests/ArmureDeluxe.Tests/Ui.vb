@@ -159,6 +159,19 @@ Public Module Ui
     End Sub
 
     ''' <summary>
+    ''' Starts a game as StartGame does, runs Body on the board, and ends the game with «Terminer
+    ''' une partie», whatever Body does.
+    ''' </summary>
+    Sub PlayGame(ByVal Names() As String, ByVal Computer() As Boolean, ByVal Body As Action(Of Quete))
+        StartGame(Names, Computer)
+        Try
+            Body(Board())
+        Finally
+            Click(Board().TerminerUnePartieToolStripMenuItem)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The game's main window, as the application object names it, shown once for the whole run.
     ''' </summary>
     Function Board() As Quete

@@ -640,6 +640,8 @@ Public Class ArmureActiv
 
         'Load User Selection
         Dim SetFile As String = "Quete.set"
+        ' With no configuration saved yet, there is nothing to load and the cards stay as they are.
+        If Not My.Computer.FileSystem.FileExists(SetFile) Then Exit Sub
         Dim Input As New IO.StreamReader(SetFile)
 
         ' The count is rebuilt from the file rather than adjusted, because every card value is

@@ -223,8 +223,8 @@ Public Class ArmureMoins
                 PicStum2.Image = System.Drawing.Image.FromFile("Zcarte27.gif")
                 PicStum3.Image = System.Drawing.Image.FromFile("Zcarte26.gif")
 
-                PicFlam1.Image = System.Drawing.Image.FromFile("Zcarte42.gif")
-                PicFlam2.Image = System.Drawing.Image.FromFile("Zcarte33.gif")
+                PicFlam1.Image = System.Drawing.Image.FromFile("Zcarte33.gif")
+                PicFlam2.Image = System.Drawing.Image.FromFile("Zcarte42.gif")
                 PicFlam3.Image = System.Drawing.Image.FromFile("Zcarte43.gif")
                 PicFlam4.Image = System.Drawing.Image.FromFile("Zcarte41.gif")
                 PicFlam5.Image = System.Drawing.Image.FromFile("Zcarte37.gif")

@@ -201,10 +201,14 @@ Public Class ScreenTests
 
     <Fact>
     Sub TheCardConfigurationIsSavedToQueteSetAndReadBack()
-        Dim Saved() As String = Nothing, Read As String = Nothing
+        Dim Saved() As String = Nothing, Read As String = Nothing, Unsaved() As String = Nothing
         Ui.Run(Sub()
                    Ui.InFolder({}, Sub()
                                        InCardSelection(Sub(A)
+                                                           ' Nothing saved yet: the cards stay as they are.
+                                                           Dim Before As String = String.Join("", CardActiv)
+                                                           Ui.Click(A.RecupConfig)
+                                                           Unsaved = {Before, String.Join("", CardActiv)}
                                                            Ui.Click(CardCat(3))
                                                            Ui.Click(ActCard(Enumerable.Range(1, 15).First(Function(S) ActCard(S).Visible)))
                                                            Ui.Click(A.SauveConfig)
@@ -216,6 +220,7 @@ Public Class ScreenTests
                                                        End Sub)
                                    End Sub)
                End Sub)
+        Assert.Equal(Unsaved(0), Unsaved(1))
         Assert.Equal(79, Saved.Length)
         Assert.Equal(1, Saved.Take(49).Where(Function(L) L = "0").Count())
         Assert.InRange(Array.IndexOf(Saved, "0") + 1, 5, 10)
@@ -355,41 +360,56 @@ Public Class ScreenTests
 
     <Fact>
     Sub ArmureDescribesEachPieceAndOpensItsTwoPagedCardLists()
-        Dim Texts As New List(Of String), Pages As New List(Of Boolean())
+        Dim Texts As New List(Of String), Pages As New List(Of Boolean()), Words As New Dictionary(Of Integer, HashSet(Of String))
         Ui.Run(Sub()
-                   Ui.Board()
-                   For Piece As Integer = 1 To 6
-                       ArmorMenu = Piece
-                       Ui.Expect("Armure", Sub(F)
-                                               Texts.Add(Jeu.Armure.Descrip.Text)
-                                               If ArmorMenu = 1 Then
-                                                   Ui.Click(Jeu.Armure.ArmorStre)
-                                                   Ui.Click(Jeu.Armure.ArmorWeak)
-                                               End If
-                                               Ui.Click(Jeu.Armure.Sortie)
-                                           End Sub)
-                       If Piece = 1 Then
-                           Ui.Expect("ArmurePlus", Sub(F)
-                                                       Dim P As ArmurePlus = Jeu.ArmurePlus
-                                                       Pages.Add({P.TitrePlus.Text.EndsWith("Casque du Salut"), P.FLove.Visible, P.FLast.Visible})
-                                                       Ui.Click(P.PageNext)
-                                                       Pages.Add({P.PagePrev.Enabled, P.FLove.Visible, P.FLast.Visible})
-                                                       Ui.Click(P.PagePrev)
-                                                       Pages.Add({P.PageNext.Enabled, P.FLove.Visible, P.FLast.Visible})
-                                                       Ui.Click(P.SortiePlus)
-                                                   End Sub)
-                           Ui.Expect("ArmureMoins", Sub(F)
-                                                        Dim M As ArmureMoins = Jeu.ArmureMoins
-                                                        Pages.Add({M.TitreMoins.Text.EndsWith("Casque du Salut"), M.FArrow.Visible, M.FLas.Visible})
-                                                        Ui.Click(M.PageNext)
-                                                        Pages.Add({M.PagePrev.Enabled, M.FArrow.Visible, M.FLas.Visible})
-                                                        Ui.Click(M.PagePrev)
-                                                        Pages.Add({M.PageNext.Enabled, M.FArrow.Visible, M.FLas.Visible})
-                                                        Ui.Click(M.SortiePlus)
-                                                    End Sub)
-                       End If
-                       Jeu.Armure.ShowDialog()
-                   Next
+                   ' Each weakness card is written with its number as its width, to tell which card shows.
+                   Ui.InFolder({}, Sub()
+                                       For N As Integer = 32 To 46
+                                           Using Picture As New Bitmap(N, 1)
+                                               Picture.Save("Zcarte" & N & ".gif", Imaging.ImageFormat.Gif)
+                                           End Using
+                                           Words(N) = New HashSet(Of String)
+                                       Next
+                                       Ui.Board()
+                                       For Piece As Integer = 1 To 6
+                                           ArmorMenu = Piece
+                                           Ui.Expect("Armure", Sub(F)
+                                                                   Texts.Add(Jeu.Armure.Descrip.Text)
+                                                                   If ArmorMenu = 1 Then Ui.Click(Jeu.Armure.ArmorStre)
+                                                                   Ui.Click(Jeu.Armure.ArmorWeak)
+                                                                   Ui.Click(Jeu.Armure.Sortie)
+                                                               End Sub)
+                                           If Piece = 1 Then
+                                               Ui.Expect("ArmurePlus", Sub(F)
+                                                                           Dim P As ArmurePlus = Jeu.ArmurePlus
+                                                                           Pages.Add({P.TitrePlus.Text.EndsWith("Casque du Salut"), P.FLove.Visible, P.FLast.Visible})
+                                                                           Ui.Click(P.PageNext)
+                                                                           Pages.Add({P.PagePrev.Enabled, P.FLove.Visible, P.FLast.Visible})
+                                                                           Ui.Click(P.PagePrev)
+                                                                           Pages.Add({P.PageNext.Enabled, P.FLove.Visible, P.FLast.Visible})
+                                                                           Ui.Click(P.SortiePlus)
+                                                                       End Sub)
+                                           End If
+                                           Ui.Expect("ArmureMoins", Sub(F)
+                                                                        Dim M As ArmureMoins = Jeu.ArmureMoins
+                                                                        ' The caption words under the five cards, left to right.
+                                                                        Dim Under() As String = M.FArrow2.Text.Split({"  "}, StringSplitOptions.RemoveEmptyEntries).Select(Function(W) W.Trim()).Where(Function(W) W <> "").ToArray()
+                                                                        Dim Cards() As PictureBox = {M.PicFlam1, M.PicFlam2, M.PicFlam3, M.PicFlam4, M.PicFlam5}
+                                                                        For C As Integer = 0 To 4
+                                                                            Words(Cards(C).Image.Width).Add(Under(C))
+                                                                        Next
+                                                                        If ArmorMenu = 1 Then
+                                                                            Pages.Add({M.TitreMoins.Text.EndsWith("Casque du Salut"), M.FArrow.Visible, M.FLas.Visible})
+                                                                            Ui.Click(M.PageNext)
+                                                                            Pages.Add({M.PagePrev.Enabled, M.FArrow.Visible, M.FLas.Visible})
+                                                                            Ui.Click(M.PagePrev)
+                                                                            Pages.Add({M.PageNext.Enabled, M.FArrow.Visible, M.FLas.Visible})
+                                                                        End If
+                                                                        Ui.Click(M.SortiePlus)
+                                                                    End Sub)
+                                           Jeu.Armure.ShowDialog()
+                                       Next
+                                   End Sub)
                End Sub)
         Dim Names() As String = {"casque", "cuirasse", "ceinture", "épée", "bouclier", "chaussures"}
         For Piece As Integer = 0 To 5
@@ -399,6 +419,8 @@ Public Class ScreenTests
         Assert.Equal(6, Texts.Distinct().Count())
         Dim PageOne() As Boolean = {True, True, False}, PageTwo() As Boolean = {True, False, True}
         Assert.Equal({PageOne, PageTwo, PageOne, PageOne, PageTwo, PageOne}, Pages)
+        ' A card shows under the same word whatever the piece.
+        Assert.True(Words.Values.All(Function(W) W.Count <= 1))
     End Sub
 
 End Class

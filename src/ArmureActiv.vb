@@ -814,8 +814,8 @@ Public Class ArmureActiv
     End Sub
 
     ''' <summary>
-    ''' Sets cards 1 to 49 active and clears the deactivation count. Cards 50 to 79 keep their
-    ''' stored values.
+    ''' Sets cards 1 to 49 active. Cards 50 to 79 keep their stored values, so the deactivation
+    ''' count is left with those of them that are inactive.
     ''' </summary>
     Private Sub ActiveAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActiveAll.Click
 
@@ -824,6 +824,12 @@ Public Class ArmureActiv
         Next
 
         NoDesac = 0
+        For I = 50 To 79
+            If CardActiv(I) = 0 Then NoDesac = NoDesac + 1
+        Next
+
+        ' The boxes of categories 8 and 9 show cards 50 to 79, which keep their values.
+        If CardCat(8).Checked Or CardCat(9).Checked Then Exit Sub
 
         ' All 15 slots are checked, visible or not. Hidden slots are reset from CardActiv on the
         ' next category choice, and setting Checked here raises no Click.

@@ -9,10 +9,12 @@ Public Class Quete
         QueteLogo.ShowDialog()
         ' The board opens as Winner.SettingOpt leaves it: no game on.
         Winner.SettingOpt()
-        ' Cards 50 to 79 belong to the Deluxe edition only and stay inactive.
+        ' Cards 50 to 79 belong to the Deluxe edition only and stay inactive. They count among the 40
+        ' deactivations, as RecupConfig counts them, so that 39 cards are left for the 36 candles.
         For I = 1 To 49
             CardActiv(I) = 1
         Next I
+        NoDesac = 30
         ' Number of questions in each category: 50 for Quiz de Base, 500 for the others.
         VolData(1) = 50
         For I = 2 To 14

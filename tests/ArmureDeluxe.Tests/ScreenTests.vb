@@ -192,10 +192,11 @@ Public Class ScreenTests
                                        Ui.Click(A.ActiveAll)
                                    End Sub)
                End Sub)
-        Assert.Equal(40, Count)
+        ' The 30 cards of the Deluxe edition count among the 40, so that 39 are left for 36 candles.
+        Assert.Equal(10, Count)
         Assert.True(Refused)
-        Assert.Equal({40, 40}, After)
-        Assert.Equal(0, NoDesac)
+        Assert.Equal({40, 10}, After)
+        Assert.Equal(30, NoDesac)
         Assert.True(Enumerable.Range(1, 49).All(Function(N) CardActiv(N) = 1))
     End Sub
 

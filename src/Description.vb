@@ -332,6 +332,7 @@ Public Class Description
             Answer(I).Checked = False
             LabelNo(I).Visible = True
         Next I
+        Refer.Text = ""   ' Efface la référence
 
         ' Resets the guard in GestionReponse, so the next pick is evaluated.
         DeclareArmure.ResOk = 0       ' Aucune réponse n'a été donnée, Initialisation pour la 1ère fois

@@ -26,11 +26,12 @@ Public Class Pensee
     PensNo = CInt(Int(Rnd() * 1000) + 1)
   Loop
   ' The loop above treats any nonzero slot as already used, and this 1 is what it tests against.
-  PensNoChk(PensNo) = 1
+  ' Slot 0 holds no thought: marked, it makes the loop below draw on the first load, when PensNo
+  ' is still 0.
+  PensNoChk(0) = 1
 
-  ' The first block has just set the slot for the current PensNo to 1, so this loop always draws
-  ' again at least once. The number shown is therefore never the one marked above, and each load
-  ' marks two numbers in all.
+  ' After the first load the number drawn above is still unmarked, so this loop keeps it, and
+  ' each load marks one number, the one shown.
   Do While PensNoChk(PensNo) <> 0
     Randomize()
     PensNo = CInt(Int(Rnd() * 1000) + 1)

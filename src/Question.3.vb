@@ -174,7 +174,7 @@ Partial Public Class Question
                 AngDesac(ZOrd(4)) = 1
             Case 2
                 AnswerMain(ZOrd(3)).Visible = False
-                AnswTextMain(ZOrd(3)).Font = New Font(AnswTextMain(ZOrd(3)).Font, AnswTextMain(ZOrd(4)).Font.Style Or FontStyle.Strikeout)
+                AnswTextMain(ZOrd(3)).Font = New Font(AnswTextMain(ZOrd(3)).Font, AnswTextMain(ZOrd(3)).Font.Style Or FontStyle.Strikeout)
                 AngDesac(ZOrd(3)) = 1
         End Select
         ' Anges is the player's own stock of help; it is spent once per help given.

@@ -128,4 +128,5 @@ Partial Class Categorie
     Friend WithEvents OrderChar As System.Windows.Forms.Button
     Friend WithEvents OrderBooks As System.Windows.Forms.Button
     Friend WithEvents OrderJesus As System.Windows.Forms.Button
+    Public WithEvents Label1 As System.Windows.Forms.Label
 End Class

@@ -1,4 +1,0 @@
-Partial Class Question
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -10,9 +10,9 @@ Public Class ArmureActiv
     ''' </summary>
     Private Sub ArmureActiv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' CheckingCardBox does nothing while DummyVar is 0. Setting it here lets counting start
+        ' CheckingCardBox does nothing while ActivLoaded is 0. Setting it here lets counting start
         ' once the form is loaded.
-        DummyVar = 1
+        ActivLoaded = 1
 
         DeluxeOnly1.Visible = False
         DeluxeOnly2.Visible = False
@@ -422,7 +422,7 @@ Public Class ArmureActiv
     Public Sub CheckingCardBox()
         'Décompte des cartes désactivées
 
-        If DummyVar = 0 Then Exit Sub
+        If ActivLoaded = 0 Then Exit Sub
 
         ' Checking a box always lowers the count by one. This relies on the box having been
         ' unchecked just before.

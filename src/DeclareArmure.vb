@@ -141,7 +141,7 @@ Module DeclareArmure
     Public PZ As Integer
     Public ZOrd(4) As Integer
     Public ForceOrdi(4) As Integer
-    Public DummyVar As Integer
+    Public ActivLoaded As Integer
     Public StepLay(4), StepLa(4) As Single
     Public AngelCount As Integer
     Public Descr(3) As String

@@ -338,7 +338,7 @@ Public Class Description
         DeclareArmure.ResOk = 0       ' Aucune réponse n'a été donnée, Initialisation pour la 1ère fois
     End Sub
 
-    Private Sub Starting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sortie.Click
+    Private Sub Sortie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sortie.Click
         ' Closing is the only way out, since ControlBox is off in the designer.
         Close()  ' Abandon et retourne au début de la procédure à l'aide des déclarations
     End Sub

@@ -385,7 +385,7 @@ Public Class ArmureActiv
     Private Sub ActCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActCard0.CheckedChanged
 
         ' The Tag of each box holds its slot number, which CheckingCardBox reads through II.
-        II = CInt(sender.Tag)
+        II = sender.Tag
 
         CheckingCardBox()
 
@@ -402,14 +402,14 @@ Public Class ArmureActiv
         If CardCat(8).Checked Then Exit Sub
         If CardCat(9).Checked Then Exit Sub
 
-        If ActCard(CInt(sender.Tag)).Checked Then
-            ActCard(CInt(sender.Tag)).Checked = False
-        ElseIf Not ActCard(CInt(sender.Tag)).Checked Then
-            ActCard(CInt(sender.Tag)).Checked = True
+        If ActCard(sender.Tag).Checked Then
+            ActCard(sender.Tag).Checked = False
+        ElseIf Not ActCard(sender.Tag).Checked Then
+            ActCard(sender.Tag).Checked = True
         End If
 
         ' Assigned after the flip, so that CheckingCardBox sees the new state.
-        II = CInt(sender.Tag)
+        II = sender.Tag
         CheckingCardBox()
 
     End Sub
@@ -649,7 +649,7 @@ Public Class ArmureActiv
         NoDesac = 0
 
         For I = 1 To 79
-            CardActiv(I) = CInt(Input.ReadLine)
+            CardActiv(I) = Input.ReadLine
             ' Only 0 is counted as deactivated. Any other value is not counted, and only 1 shows
             ' as checked.
             If CardActiv(I) = 0 Then NoDesac = NoDesac + 1
@@ -802,8 +802,7 @@ Public Class ArmureActiv
     ''' </summary>
     Private Sub SauveConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SauveConfig.Click
 
-        Dim SetFile As String = "Quete.set"
-        Dim Output As New IO.StreamWriter(SetFile)
+        Dim Output As New IO.StreamWriter("Quete.set")
 
         For I = 1 To 79
             Output.WriteLine(CardActiv(I))

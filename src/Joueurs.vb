@@ -111,11 +111,11 @@ Public Class Joueurs
             ' gives 17%, 11 gives 9.1% and 20 gives 5%.
             StepLa(I) = 100 / NoLayer(I).Value
             If StepLa(I) < 10 Then
-                LayerPerc(I).Text = CStr(Int(StepLa(I) * 10 + 0.5) / 10) & "%"
+                LayerPerc(I).Text = Int(StepLa(I) * 10 + 0.5) / 10 & "%"
             ElseIf (StepLa(I) - Int(StepLa(I))) >= 0.5 Then
-                LayerPerc(I).Text = CStr(Int(StepLa(I) + 1)) & "%"
+                LayerPerc(I).Text = Int(StepLa(I) + 1) & "%"
             Else
-                LayerPerc(I).Text = CStr(Int(StepLa(I))) & "%"
+                LayerPerc(I).Text = Int(StepLa(I)) & "%"
             End If
         Next I
 
@@ -149,11 +149,11 @@ Public Class Joueurs
         ' This uses the same rounding as in Joueurs_Load, and the two must stay in step.
         StepLa(sender.Tag) = 100 / NoLayer(sender.Tag).Value
         If StepLa(sender.Tag) < 10 Then
-            LayerPerc(sender.Tag).Text = CStr(Int(StepLa(sender.Tag) * 10 + 0.5) / 10) & "%"
+            LayerPerc(sender.Tag).Text = Int(StepLa(sender.Tag) * 10 + 0.5) / 10 & "%"
         ElseIf (StepLa(sender.Tag) - Int(StepLa(sender.Tag))) >= 0.5 Then
-            LayerPerc(sender.Tag).Text = CStr(Int(StepLa(sender.Tag) + 1)) & "%"
+            LayerPerc(sender.Tag).Text = Int(StepLa(sender.Tag) + 1) & "%"
         Else
-            LayerPerc(sender.Tag).Text = CStr(Int(StepLa(sender.Tag))) & "%"
+            LayerPerc(sender.Tag).Text = Int(StepLa(sender.Tag)) & "%"
         End If
     End Sub
 

@@ -23,7 +23,7 @@ Public Class Pensee
     ' Rnd() = 0 gives 1, and Rnd() = 0.9995 gives Int(999.5) + 1 = 1000. PensNoChk must accept
     ' indexes up to 1000. Changing the 1000 here also means changing the range split below and
     ' adding matching Case entries.
-    PensNo = CInt(Int(Rnd() * 1000) + 1)
+    PensNo = Int(Rnd() * 1000) + 1
   Loop
   ' The loop above treats any nonzero slot as already used, and this 1 is what it tests against.
   ' Slot 0 holds no thought: marked, it makes the loop below draw on the first load, when PensNo
@@ -34,7 +34,7 @@ Public Class Pensee
   ' each load marks one number, the one shown.
   Do While PensNoChk(PensNo) <> 0
     Randomize()
-    PensNo = CInt(Int(Rnd() * 1000) + 1)
+    PensNo = Int(Rnd() * 1000) + 1
   Loop
   ' The number marked here is the one whose text is displayed.
   PensNoChk(PensNo) = 1

@@ -58,16 +58,16 @@ Partial Public Class Question
         ' are kept.
         FaceJoueur.Image = Image.FromFile(PIC)
 
-        Meter1.Value = CInt(ZHelm(RankJ))
-        Meter2.Value = CInt(ZBrea(RankJ))
-        Meter3.Value = CInt(ZBelt(RankJ))
-        Meter4.Value = CInt(ZSwor(RankJ))
-        Meter5.Value = CInt(ZShie(RankJ))
-        Meter6.Value = CInt(ZShoe(RankJ))
+        Meter1.Value = ZHelm(RankJ)
+        Meter2.Value = ZBrea(RankJ)
+        Meter3.Value = ZBelt(RankJ)
+        Meter4.Value = ZSwor(RankJ)
+        Meter5.Value = ZShie(RankJ)
+        Meter6.Value = ZShoe(RankJ)
         ' The overall meter is the plain average of the six pieces: 60, 60, 60, 60, 60 and 90 give
-        ' 65. CInt rounds it for the meter.
+        ' 65. The meter takes it rounded.
         ZOver(RankJ) = (ZHelm(RankJ) + ZBrea(RankJ) + ZBelt(RankJ) + ZSwor(RankJ) + ZShie(RankJ) + ZShoe(RankJ)) / 6
-        MeterOverall.Value = CInt(ZOver(RankJ))
+        MeterOverall.Value = ZOver(RankJ)
 
         '-- Init .Text
         Text1.Text = Anges(RankJ)

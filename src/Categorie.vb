@@ -15,8 +15,8 @@ Partial Public Class Categorie
             AddHandler CheckCat(I).Click, AddressOf Me.CheckCat_Click
             ' The reset has to come before the file checks below, which disable locked categories
             ' again; done the other way round, those locks would be undone.
-            CheckCat(I).Enabled = 1
-            CheckCat(I).Checked = 0
+            CheckCat(I).Enabled = True
+            CheckCat(I).Checked = False
             I = I + 1
         End While
 
@@ -38,120 +38,120 @@ Partial Public Class Categorie
         NoHagCount = 1
 
         If My.Computer.FileSystem.FileExists("General1.qad") Then
-            Me.OrderGen1.Visible = 0
+            Me.OrderGen1.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderGen1.Visible = 1
+            Me.OrderGen1.Visible = True
             ' A missing file shows that category's order button and locks its checkbox. Each later
             ' check follows the same pairing: one file, one Order button, one CheckCat from 3 to
             ' 14.
-            Me.CheckCat2.Enabled = 0
+            Me.CheckCat2.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("General2.qad") Then
-            Me.OrderGen2.Visible = 0
+            Me.OrderGen2.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderGen2.Visible = 1
-            Me.CheckCat3.Enabled = 0
+            Me.OrderGen2.Visible = True
+            Me.CheckCat3.Enabled = False
 
         End If
         If My.Computer.FileSystem.FileExists("Citation.qad") Then
-            Me.OrderQuote.Visible = 0
+            Me.OrderQuote.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderQuote.Visible = 1
-            Me.CheckCat4.Enabled = 0
+            Me.OrderQuote.Visible = True
+            Me.CheckCat4.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("Perso.qad") Then
-            Me.OrderChar.Visible = 0
+            Me.OrderChar.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderChar.Visible = 1
-            Me.CheckCat5.Enabled = 0
+            Me.OrderChar.Visible = True
+            Me.CheckCat5.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("Livres.qad") Then
-            Me.OrderBooks.Visible = 0
+            Me.OrderBooks.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderBooks.Visible = 1
-            Me.CheckCat6.Enabled = 0
+            Me.OrderBooks.Visible = True
+            Me.CheckCat6.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("Jesus.qad") Then
-            Me.OrderJesus.Visible = 0
+            Me.OrderJesus.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderJesus.Visible = 1
-            Me.CheckCat7.Enabled = 0
+            Me.OrderJesus.Visible = True
+            Me.CheckCat7.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("Enfants.qad") Then
-            Me.OrderChild.Visible = 0
+            Me.OrderChild.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderChild.Visible = 1
-            Me.CheckCat8.Enabled = 0
+            Me.OrderChild.Visible = True
+            Me.CheckCat8.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("Sagesse.qad") Then
-            Me.OrderPoet.Visible = 0
+            Me.OrderPoet.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderPoet.Visible = 1
-            Me.CheckCat9.Enabled = 0
+            Me.OrderPoet.Visible = True
+            Me.CheckCat9.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("Prophete.qad") Then
-            Me.OrderProph.Visible = 0
+            Me.OrderProph.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderProph.Visible = 1
-            Me.CheckCat10.Enabled = 0
+            Me.OrderProph.Visible = True
+            Me.CheckCat10.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("Chrono.qad") Then
-            Me.OrderTime.Visible = 0
+            Me.OrderTime.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderTime.Visible = 1
-            Me.CheckCat11.Enabled = 0
+            Me.OrderTime.Visible = True
+            Me.CheckCat11.Enabled = False
 
         End If
         If My.Computer.FileSystem.FileExists("Geo.qad") Then
-            Me.OrderGeo.Visible = 0
+            Me.OrderGeo.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderGeo.Visible = 1
-            Me.CheckCat12.Enabled = 0
+            Me.OrderGeo.Visible = True
+            Me.CheckCat12.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("Curieux.qad") Then
-            Me.OrderCurio.Visible = 0
+            Me.OrderCurio.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderCurio.Visible = 1
-            Me.CheckCat13.Enabled = 0
+            Me.OrderCurio.Visible = True
+            Me.CheckCat13.Enabled = False
 
         End If
 
         If My.Computer.FileSystem.FileExists("Nombres.qad") Then
-            Me.OrderNumb.Visible = 0
+            Me.OrderNumb.Visible = False
             NoHagCount = NoHagCount + 1
         Else
-            Me.OrderNumb.Visible = 1
-            Me.CheckCat14.Enabled = 0
+            Me.OrderNumb.Visible = True
+            Me.CheckCat14.Enabled = False
 
         End If
 
@@ -185,7 +185,7 @@ Partial Public Class Categorie
         I = 1
         While I < 15
             If CheckCat(I).Enabled = True Then
-                CheckCat(I).Checked = 1
+                CheckCat(I).Checked = True
                 ZCatPlay(IdCateg, I) = 1
             End If
             I = I + 1
@@ -198,7 +198,7 @@ Partial Public Class Categorie
         ' Unlike SelectAll, this also clears locked categories. Index 0 is left alone by both.
         I = 1
         While I < 15
-            CheckCat(I).Checked = 0
+            CheckCat(I).Checked = False
             ZCatPlay(IdCateg, I) = 0
             I = I + 1
         End While

@@ -158,7 +158,7 @@ Partial Public Class Question
     Private Sub HelpAngel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpAngel.Click
         ' At most two wrong answers can be removed per question, always leaving two choices.
         If AngelCount = 2 Then
-            Reponse = "Désolé, aucune autre aide n'est disponible pour cette question." & Chr(10) & Chr(10) & "Veuillez choisir entre les deux réponses restantes."
+            Reponse = "Désolé, aucune autre aide n'est disponible pour cette question." & vbLf & vbLf & "Veuillez choisir entre les deux réponses restantes."
             MessageBox.Show(Reponse, "La Quête de l'Armure de Dieu - Aucune autre aide disponible",
                                                             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Sortie.Focus() : Exit Sub
@@ -203,13 +203,13 @@ Partial Public Class Question
         ' LetOrdi.
         DeclTime4 = 0 : If ResOk = 0 Then
             If PlayHum(RankJ) = 1 Then
-                Reponse = "Aucune réponse n'a été donnée." & Chr(10) & Chr(10) & "Veuillez répondre à la question avant de continuer."
+                Reponse = "Aucune réponse n'a été donnée." & vbLf & vbLf & "Veuillez répondre à la question avant de continuer."
                 MessageBox.Show(Reponse, "La Quête de l'Armure de Dieu - Aucune réponse n'a été donnée.",
                                                          MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Sortie.Focus()
                 Exit Sub
             Else
-                Reponse = Nam(RankJ) & " n'a pas répondu à la question." & Chr(10) & Chr(10) &
+                Reponse = Nam(RankJ) & " n'a pas répondu à la question." & vbLf & vbLf &
                                        "Veuillez permettre à " & Nam(RankJ) & " de répondre à la question avant de continuer."
                 MessageBox.Show(Reponse, "La Quête de l'Armure de Dieu - Aucune réponse donnée.",
                                                          MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

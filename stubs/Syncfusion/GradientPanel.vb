@@ -2,8 +2,6 @@
 ' serves. It is a Panel that draws its border in Border3DStyle, or in BorderSingle when its
 ' BorderStyle is FixedSingle.
 Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace Syncfusion.Windows.Forms.Tools
 

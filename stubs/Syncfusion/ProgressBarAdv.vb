@@ -4,9 +4,7 @@
 ' written in FontColor. It keeps only the properties that the game's designers and code set; those
 ' it does not draw with are stored as they are given.
 Imports System.ComponentModel
-Imports System.Drawing
 Imports System.Drawing.Drawing2D
-Imports System.Windows.Forms
 
 Namespace Syncfusion.Windows.Forms.Tools
 
